@@ -1,6 +1,6 @@
 Imports ADODB
 
-Partial Public Class ColoriNewPuntaMouse
+Partial Friend Class ColoriNewPuntaMouse
     Inherits System.Windows.Forms.Form
 
 #Region ":"
