@@ -103,9 +103,9 @@ Partial Friend Class ColoriNewPuntaMouse
         Blocca = True
         ' FromOle reads the same &H00BBGGRR layout that GetPixel returns.
         ColorePixel.BackColor = System.Drawing.ColorTranslator.FromOle(rtn)
-        ' Hex$ drops leading zeros, so the padding keeps six digits, e.g. rtn = &HFF gives
-        ' "0000FF".
-        Colore.Text = Microsoft.VisualBasic.Right("000000" & Hex$(rtn), 6)
+        ' Dec2HexColor reads the COLORREF's bytes in R, G, B order, so the code is RRGGBB as
+        ' everywhere else in the program, e.g. rtn = &HFF (pure red) gives "FF0000".
+        Colore.Text = Mid(Dec2HexColor(rtn), 2)
         Label3.Text = "#" & Colore.Text
         Label4.BackColor = System.Drawing.ColorTranslator.FromOle(rtn)
         Label6.BackColor = System.Drawing.ColorTranslator.FromOle(rtn)

@@ -10,6 +10,26 @@ Partial Friend Class MyColori
     Public WithEvents Label1 As System.Windows.Forms.Label
     Public WithEvents Label3 As System.Windows.Forms.Label
 
+    Private Sub MyColori_Load(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles Me.Load
+        ' The swatch codes are the Tags that LeggiDefault sets.
+        LeggiDefault()
+    End Sub
+
+    Private Sub Button1_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles Button1.Click
+        ' "Prima Riga" takes the code of the swatch last chosen.
+        TextBox1.Text = Label1.Text
+    End Sub
+
+    Private Sub Button2_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles Button2.Click
+        ' "Seconda Riga" takes the code of the swatch last chosen.
+        TextBox2.Text = Label1.Text
+    End Sub
+
+    Private Sub TextBox_TextChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles TextBox1.TextChanged, TextBox2.TextChanged
+        ' "Scrivi LOG e salva" writes both rows, so it waits until both hold text.
+        Command1.Enabled = Len(TextBox1.Text) > 0 And Len(TextBox2.Text) > 0
+    End Sub
+
     Private Sub Colori_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles Colori.Click
         On Error Resume Next
         Dim index As Short = Colori.GetIndex(eventSender)

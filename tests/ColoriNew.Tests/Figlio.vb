@@ -52,22 +52,40 @@ Public Module Figlio
     End Function
 
     ''' <summary>
-    ''' Answers the next message box with Risposta from a timer started before the click, and
-    ''' prints its title and text.
+    ''' Answers the next modal dialogs (message boxes, a colour dialog) in turn with Risposte, from
+    ''' a timer started before the click, and prints the title and text of each.
     ''' </summary>
-    Public Sub Rispondi(ByVal Risposta As DialogResult)
+    Public Sub Rispondi(ByVal ParamArray Risposte As DialogResult())
+        Dim DaDare As New Queue(Of DialogResult)(Risposte)
+        Dim Risposta As Form = Nothing
         Dim Orologio As New Timer With {.Interval = 200}
         AddHandler Orologio.Tick,
             Sub()
                 For Each Finestra As Form In Application.OpenForms
-                    If Finestra.GetType().Name = "MessageBoxForm" Then
-                        Orologio.Stop()
-                        Console.WriteLine(Finestra.Text & ": " & Finestra.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Finestra))
-                        Finestra.DialogResult = Risposta
+                    If Finestra.Modal AndAlso Finestra IsNot Risposta Then
+                        Risposta = Finestra
+                        Dim Testo = Finestra.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                        Console.WriteLine(Finestra.Text & ": " & If(Testo Is Nothing, "", Testo.GetValue(Finestra)))
+                        Finestra.DialogResult = DaDare.Dequeue()
+                        If DaDare.Count = 0 Then Orologio.Stop()
                         Exit For
                     End If
                 Next
             End Sub
         Orologio.Start()
+    End Sub
+
+    ''' <summary>Raises an event of a control that has no Perform method, as a user's action would.</summary>
+    Public Sub Solleva(ByVal Controllo As Control, ByVal Evento As String, ByVal Argomenti As EventArgs)
+        Controllo.GetType().GetMethod("On" & Evento, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {Argomenti.GetType()}, Nothing).Invoke(Controllo, {Argomenti})
+    End Sub
+
+    ''' <summary>Lets the windows work, and their timers tick, for the given time.</summary>
+    Public Sub Attendi(ByVal Millisecondi As Integer)
+        Dim Fine = Date.Now.AddMilliseconds(Millisecondi)
+        While Date.Now < Fine
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
     End Sub
 End Module
