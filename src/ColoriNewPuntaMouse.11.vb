@@ -386,6 +386,25 @@ Partial Friend Class ColoriNewPuntaMouse
     End Sub
 
     ''' <summary>
+    ''' Same sequence as _Colori_218_Click for the last two colour swatches, previewing the colour
+    ''' of the one clicked.
+    ''' </summary>
+    Private Sub _Colori_238_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _Colori_238.Click, _Colori_239.Click
+        GroupBox1.Text = Label3.Text
+        Tempo.Enabled = False
+        Label4.BackColor = sender.BackColor
+        Label6.BackColor = sender.BackColor
+        Label8.BackColor = sender.BackColor
+        Me.BackColor = sender.BackColor
+        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = 6 Then
+            Button2_Click_1(sender, e)
+        Else
+            Tempo.Enabled = True
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Grey swatches go through the same steps as the colour swatches. The prompt and its title do
     ''' not tell a grey apart from a colour, and Button2_Click_1 gets the grey swatch as sender.
     ''' </summary>

@@ -53,9 +53,9 @@ Public Class ColoriNewPuntaMouseTests
         End If
         Dim Form = Finestra()
         Rispondi(DialogResult.No)
-        Form._Colori_5.PerformClick()
+        Form._Colori_239.PerformClick()
         For Each Anteprima In {Form.Label4, Form.Label6, Form.Label8, Form}
-            Assert.Equal(Form._Colori_5.BackColor, Anteprima.BackColor)
+            Assert.Equal(Form._Colori_239.BackColor, Anteprima.BackColor)
         Next
         Assert.True(Form.Tempo.Enabled)
         Rispondi(DialogResult.No)
