@@ -52,7 +52,8 @@ Public Module Figlio
     End Function
 
     ''' <summary>
-    ''' Answers the next modal dialogs (message boxes, a colour dialog) in turn with Risposte, from
+    ''' Answers the next modal dialogs (message boxes, a colour dialog, a window shown as a dialog) in
+    ''' turn with Risposte, from
     ''' a timer started before the click, and prints the title and text of each.
     ''' </summary>
     Public Sub Rispondi(ByVal ParamArray Risposte As DialogResult())

@@ -83,21 +83,13 @@ Public Class MyColoriTests
     End Sub
 
     <Fact> Public Sub ColoriPuntaMouseOpensThePointerColourWindow()
-        If Esegui(Me) IsNot Nothing Then Return
-        Dim Aperta As Form = Nothing
-        Dim Orologio As New Timer With {.Interval = 200}
-        AddHandler Orologio.Tick,
-            Sub()
-                For Each Aperta In Application.OpenForms
-                    If TypeOf Aperta Is ColoriNewPuntaMouse Then
-                        Orologio.Stop()
-                        Aperta.Close()
-                        Exit For
-                    End If
-                Next
-            End Sub
-        Orologio.Start()
+        Dim Uscita = Esegui(Me)
+        If Uscita IsNot Nothing Then
+            Assert.Contains("Colore del pixel: ", Uscita)
+            Return
+        End If
+        ' The pointer-colour window opens as a modal dialog, so it is closed as one.
+        Rispondi(DialogResult.Cancel)
         Finestra().ColoriPuntaMouseToolStripMenuItem.PerformClick()
-        Assert.Equal("Colore del pixel", Aperta.Text)
     End Sub
 End Class
