@@ -53,8 +53,8 @@ Public Module Figlio
 
     ''' <summary>
     ''' Answers the next modal dialogs (message boxes, a colour dialog, a window shown as a dialog) in
-    ''' turn with Risposte, from
-    ''' a timer started before the click, and prints the title and text of each.
+    ''' turn with Risposte, from a timer started before the click, and prints the title and text of
+    ''' each.
     ''' </summary>
     Public Sub Rispondi(ByVal ParamArray Risposte As DialogResult())
         Dim DaDare As New Queue(Of DialogResult)(Risposte)
