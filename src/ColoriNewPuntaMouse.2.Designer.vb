@@ -830,7 +830,7 @@ Partial Class ColoriNewPuntaMouse
         '
         '_Colori_61
         '
-        Me._Colori_61.BackColor = System.Drawing.Color.FromArgb(CType(CType(105, Byte), Integer), CType(CType(230, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me._Colori_61.BackColor = System.Drawing.Color.FromArgb(CType(CType(153, Byte), Integer), CType(CType(230, Byte), Integer), CType(CType(0, Byte), Integer))
         Me._Colori_61.Cursor = System.Windows.Forms.Cursors.Default
         Me._Colori_61.FlatAppearance.BorderSize = 0
         Me._Colori_61.FlatStyle = System.Windows.Forms.FlatStyle.Flat

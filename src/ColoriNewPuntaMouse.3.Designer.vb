@@ -111,7 +111,7 @@ Partial Class ColoriNewPuntaMouse
 		Me._Colori_144.Size = New System.Drawing.Size(15, 13)
 		Me._Colori_144.TabIndex = 107
 		Me._Colori_144.UseVisualStyleBackColor = False
-		Me._Colori_145.BackColor = System.Drawing.Color.FromArgb(CType(168, Byte), CType(235, Byte), CType(255, Byte))
+		Me._Colori_145.BackColor = System.Drawing.Color.FromArgb(CType(168, Byte), CType(214, Byte), CType(255, Byte))
 		Me._Colori_145.Cursor = System.Windows.Forms.Cursors.Default
 		Me._Colori_145.FlatAppearance.BorderSize = 0
 		Me._Colori_145.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -123,7 +123,7 @@ Partial Class ColoriNewPuntaMouse
 		Me._Colori_145.Size = New System.Drawing.Size(15, 13)
 		Me._Colori_145.TabIndex = 106
 		Me._Colori_145.UseVisualStyleBackColor = False
-		Me._Colori_146.BackColor = System.Drawing.Color.FromArgb(CType(153, Byte), CType(212, Byte), CType(230, Byte))
+		Me._Colori_146.BackColor = System.Drawing.Color.FromArgb(CType(153, Byte), CType(194, Byte), CType(230, Byte))
 		Me._Colori_146.Cursor = System.Windows.Forms.Cursors.Default
 		Me._Colori_146.FlatAppearance.BorderSize = 0
 		Me._Colori_146.FlatStyle = System.Windows.Forms.FlatStyle.Flat

@@ -3,7 +3,7 @@ Partial Friend Class ColoriNewPuntaMouse
 #Region "Windows Form Designer generated code "
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart3()
 		_Colori_71.UseVisualStyleBackColor = False
-		_Colori_72.BackColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(205, Byte), CType(0, Byte))
+		_Colori_72.BackColor = System.Drawing.Color.FromArgb(CType(96, Byte), CType(205, Byte), CType(0, Byte))
 		_Colori_72.Cursor = System.Windows.Forms.Cursors.Default
 		_Colori_72.FlatAppearance.BorderSize = 0
 		_Colori_72.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -15,7 +15,7 @@ Partial Friend Class ColoriNewPuntaMouse
 		_Colori_72.Size = New System.Drawing.Size(15, 13)
 		_Colori_72.TabIndex = 186
 		_Colori_72.UseVisualStyleBackColor = False
-		_Colori_73.BackColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(168, Byte), CType(0, Byte))
+		_Colori_73.BackColor = System.Drawing.Color.FromArgb(CType(81, Byte), CType(168, Byte), CType(0, Byte))
 		_Colori_73.Cursor = System.Windows.Forms.Cursors.Default
 		_Colori_73.FlatAppearance.BorderSize = 0
 		_Colori_73.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -639,7 +639,7 @@ Partial Friend Class ColoriNewPuntaMouse
 		_Grigio_11.Size = New System.Drawing.Size(35, 13)
 		_Grigio_11.TabIndex = 134
 		_Grigio_11.UseVisualStyleBackColor = False
-		_Colori_120.BackColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(255, Byte), CType(168, Byte))
+		_Colori_120.BackColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(245, Byte), CType(245, Byte))
 		_Colori_120.Cursor = System.Windows.Forms.Cursors.Default
 		_Colori_120.FlatAppearance.BorderSize = 0
 		_Colori_120.FlatStyle = System.Windows.Forms.FlatStyle.Flat

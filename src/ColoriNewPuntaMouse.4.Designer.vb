@@ -48,7 +48,7 @@ Partial Class ColoriNewPuntaMouse
         '
         '_Colori_203
         '
-        Me._Colori_203.BackColor = System.Drawing.Color.FromArgb(CType(CType(143, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(168, Byte), Integer))
+        Me._Colori_203.BackColor = System.Drawing.Color.FromArgb(CType(CType(168, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(168, Byte), Integer))
         Me._Colori_203.Cursor = System.Windows.Forms.Cursors.Default
         Me._Colori_203.FlatAppearance.BorderSize = 0
         Me._Colori_203.FlatStyle = System.Windows.Forms.FlatStyle.Flat

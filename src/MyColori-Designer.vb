@@ -34,7 +34,7 @@ Partial Class MyColori
 		_Colori_202.Size = New System.Drawing.Size(15, 13)
 		_Colori_202.TabIndex = 43
 		_Colori_202.UseVisualStyleBackColor = False
-		_Colori_203.BackColor = System.Drawing.Color.FromARGB(143, 0, 168)
+		_Colori_203.BackColor = System.Drawing.Color.FromARGB(168, 0, 168)
 		_Colori_203.Cursor = System.Windows.Forms.Cursors.Default
 		_Colori_203.ForeColor = System.Drawing.SystemColors.ControlText
 		Colori.SetIndex(_Colori_203, CType(203, Short))

@@ -46,8 +46,8 @@ Partial Class MyColori
 		Me._Colori_119.Size = New System.Drawing.Size(15, 13)
 		Me._Colori_119.TabIndex = 135
 		Me._Colori_119.UseVisualStyleBackColor = False
-		Me._Colori_120.BackColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(255, Byte),  _
-		CType(168, Byte))
+		Me._Colori_120.BackColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(245, Byte),  _
+		CType(245, Byte))
 		Me._Colori_120.Cursor = System.Windows.Forms.Cursors.Default
 		Me._Colori_120.ForeColor = System.Drawing.SystemColors.ControlText
 		Colori.SetIndex(Me._Colori_120, CType(120, Short))
@@ -321,7 +321,7 @@ Partial Class MyColori
 		Me._Colori_144.Size = New System.Drawing.Size(15, 13)
 		Me._Colori_144.TabIndex = 107
 		Me._Colori_144.UseVisualStyleBackColor = False
-		Me._Colori_145.BackColor = System.Drawing.Color.FromArgb(CType(168, Byte), CType(235, Byte),  _
+		Me._Colori_145.BackColor = System.Drawing.Color.FromArgb(CType(168, Byte), CType(214, Byte),  _
 		CType(255, Byte))
 		Me._Colori_145.Cursor = System.Windows.Forms.Cursors.Default
 		Me._Colori_145.ForeColor = System.Drawing.SystemColors.ControlText
@@ -332,7 +332,7 @@ Partial Class MyColori
 		Me._Colori_145.Size = New System.Drawing.Size(15, 13)
 		Me._Colori_145.TabIndex = 106
 		Me._Colori_145.UseVisualStyleBackColor = False
-		Me._Colori_146.BackColor = System.Drawing.Color.FromArgb(CType(153, Byte), CType(212, Byte),  _
+		Me._Colori_146.BackColor = System.Drawing.Color.FromArgb(CType(153, Byte), CType(194, Byte),  _
 		CType(230, Byte))
 		Me._Colori_146.Cursor = System.Windows.Forms.Cursors.Default
 		Me._Colori_146.ForeColor = System.Drawing.SystemColors.ControlText

@@ -631,7 +631,7 @@ Partial Friend Class MyColori
         '
         '_Colori_2
         '
-        Me._Colori_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(230, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me._Colori_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(205, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me._Colori_2.Cursor = System.Windows.Forms.Cursors.Default
         Me._Colori_2.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Colori.SetIndex(Me._Colori_2, CType(2, Short))

@@ -395,7 +395,7 @@ Partial Class MyColori
 		'
 		'_Colori_61
 		'
-		Me._Colori_61.BackColor = System.Drawing.Color.FromArgb(CType(105, Byte), CType(230, Byte), CType(0, Byte))
+		Me._Colori_61.BackColor = System.Drawing.Color.FromArgb(CType(153, Byte), CType(230, Byte), CType(0, Byte))
 		Me._Colori_61.Cursor = System.Windows.Forms.Cursors.Default
 		Me._Colori_61.ForeColor = System.Drawing.SystemColors.ControlText
 		Colori.SetIndex(Me._Colori_61, CType(61, Short))
@@ -538,7 +538,7 @@ Partial Class MyColori
 		'
 		'_Colori_72
 		'
-		Me._Colori_72.BackColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(205, Byte), CType(0, Byte))
+		Me._Colori_72.BackColor = System.Drawing.Color.FromArgb(CType(96, Byte), CType(205, Byte), CType(0, Byte))
 		Me._Colori_72.Cursor = System.Windows.Forms.Cursors.Default
 		Me._Colori_72.ForeColor = System.Drawing.SystemColors.ControlText
 		Colori.SetIndex(Me._Colori_72, CType(72, Short))
@@ -551,7 +551,7 @@ Partial Class MyColori
 		'
 		'_Colori_73
 		'
-		Me._Colori_73.BackColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(168, Byte), CType(0, Byte))
+		Me._Colori_73.BackColor = System.Drawing.Color.FromArgb(CType(81, Byte), CType(168, Byte), CType(0, Byte))
 		Me._Colori_73.Cursor = System.Windows.Forms.Cursors.Default
 		Me._Colori_73.ForeColor = System.Drawing.SystemColors.ControlText
 		Colori.SetIndex(Me._Colori_73, CType(73, Short))

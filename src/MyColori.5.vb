@@ -37,7 +37,7 @@ Partial Friend Class MyColori
     ' steps such as 245 or 255, then 230, 205, 168 and 126.
     _Colori_0.Tag = "#F50000 -/- RGB(245.0.0)"
     _Colori_1.Tag = "#E60000 -/- RGB(230.0.0)"
-    _Colori_2.Tag = "#E60000 -/- RGB(230.0.0)"
+    _Colori_2.Tag = "#CD0000 -/- RGB(205.0.0)"
     _Colori_3.Tag = "#A80000 -/- RGB(168.0.0)"
     _Colori_4.Tag = "#7E0000 -/- RGB(126.0.0)"
 
@@ -45,7 +45,7 @@ Partial Friend Class MyColori
     ' channels follow the steps 168, 153, 137, 115, 89, e.g. #FFA8A8 has 0xA8 = 168.
     _Colori_5.Tag = "#FFA8A8 -/- RGB(255.168.168)"
     _Colori_6.Tag = "#E69999 -/- RGB(230.153.153)"
-    _Colori_7.Tag = "#CD9999 -/- RGB(205.137.137)"
+    _Colori_7.Tag = "#CD8989 -/- RGB(205.137.137)"
     _Colori_8.Tag = "#A87373 -/- RGB(168.115.115)"
     _Colori_9.Tag = "#7E5959 -/- RGB(126.89.89)"
 
@@ -57,7 +57,7 @@ Partial Friend Class MyColori
 
     _Colori_15.Tag = "#FFC0A8 -/- RGB(255.192.168)"
     _Colori_16.Tag = "#E6AE99 -/- RGB(230.174.153)"
-    _Colori_17.Tag = "#CD9C25 -/- RGB(205.156.137)"
+    _Colori_17.Tag = "#CD9C89 -/- RGB(205.156.137)"
     _Colori_18.Tag = "#A88173 -/- RGB(168.129.115)"
     _Colori_19.Tag = "#7E6359 -/- RGB(126.99.89)"
 
@@ -110,7 +110,7 @@ Partial Friend Class MyColori
     _Colori_59.Tag = "#757E59 -/- RGB(117.126.89)"
 
     _Colori_60.Tag = "#A8FF00 -/- RGB(168.255.0)"
-    _Colori_61.Tag = "#69E600 -/- RGB(105.230.0)"
+    _Colori_61.Tag = "#99E600 -/- RGB(153.230.0)"
     _Colori_62.Tag = "#89CD00 -/- RGB(137.205.0)"
     _Colori_63.Tag = "#73A800 -/- RGB(115.168.0)"
     _Colori_64.Tag = "#597E00 -/- RGB(89.126.0)"
@@ -123,8 +123,8 @@ Partial Friend Class MyColori
 
     _Colori_70.Tag = "#73FF00 -/- RGB(115.255.0)"
     _Colori_71.Tag = "#69E600 -/- RGB(105.230.0)"
-    _Colori_72.Tag = "#00CD00 -/- RGB(0.205.0)"
-    _Colori_73.Tag = "#00A800 -/- RGB(0.168.0)"
+    _Colori_72.Tag = "#60CD00 -/- RGB(96.205.0)"
+    _Colori_73.Tag = "#51A800 -/- RGB(81.168.0)"
     _Colori_74.Tag = "#417E00 -/- RGB(65.126.0)"
 
     _Colori_75.Tag = "#C0FFA8 -/- RGB(192.255.168)"
@@ -181,7 +181,7 @@ Partial Friend Class MyColori
     _Colori_118.Tag = "#73A89C -/- RGB(115.168.156)"
     _Colori_119.Tag = "#597E75 -/- RGB(89.126.117)"
 
-    _Colori_120.Tag = "#00FFA8 -/- RGB(0.255.168)"
+    _Colori_120.Tag = "#00F5F5 -/- RGB(0.245.245)"
     _Colori_121.Tag = "#00E6E6 -/- RGB(0.230.230)"
     _Colori_122.Tag = "#00CDCD -/- RGB(0.205.205)"
     _Colori_123.Tag = "#00A8A8 -/- RGB(0.168.168)"
@@ -211,8 +211,8 @@ Partial Friend Class MyColori
     _Colori_143.Tag = "#0073A8 -/- RGB(0.115.168)"
     _Colori_144.Tag = "#00597E -/- RGB(0.89.126)"
 
-    _Colori_145.Tag = "#A8EBFF -/- RGB(168.235.255)"
-    _Colori_146.Tag = "#99D4E6 -/- RGB(153.212.230)"
+    _Colori_145.Tag = "#A8D6FF -/- RGB(168.214.255)"
+    _Colori_146.Tag = "#99C2E6 -/- RGB(153.194.230)"
     _Colori_147.Tag = "#89ADCD -/- RGB(137.173.205)"
     _Colori_148.Tag = "#738FA8 -/- RGB(115.143.168)"
     _Colori_149.Tag = "#596D7E -/- RGB(89.109.126)"
@@ -280,7 +280,7 @@ Partial Friend Class MyColori
     _Colori_200.Tag = "#F500F5 -/- RGB(245.0.245)"
     _Colori_201.Tag = "#E600E6 -/- RGB(230.0.230)"
     _Colori_202.Tag = "#CD00CD -/- RGB(205.0.205)"
-    _Colori_203.Tag = "#8F00A8 -/- RGB(143.0.168)"
+    _Colori_203.Tag = "#A800A8 -/- RGB(168.0.168)"
     _Colori_204.Tag = "#7E007E -/- RGB(126.0.126)"
 
     _Colori_205.Tag = "#FFA8FF -/- RGB(255.168.255)"
@@ -331,23 +331,23 @@ Partial Friend Class MyColori
     ' grey-row text below, which matches the BackColor values set at the top of this method. Keep
     ' this block after the coloured blocks; moving it earlier would let the coloured tags win for
     ' 225 to 238.
-    _Colori_225.Tag = "#F7F7 -/- RGB(247.247.247)"
-    _Colori_226.Tag = "#EFEF -/- RGB(239.239.239)"
-    _Colori_227.Tag = "#E1E1 -/- RGB(225.225.225)"
-    _Colori_228.Tag = "#D2D2 -/- RGB(210.210.210)"
-    _Colori_229.Tag = "#C0C0 -/- RGB(192.192.192)"
-    _Colori_230.Tag = "#B2B2 -/- RGB(178.178.178)"
-    _Colori_231.Tag = "#A2A2 -/- RGB(162.162.162)"
-    _Colori_232.Tag = "#8F8F -/- RGB(143.143.143)"
-    _Colori_233.Tag = "#8080 -/- RGB(128.128.128)"
-    _Colori_234.Tag = "#5F5F -/- RGB(95.95.95)"
+    _Colori_225.Tag = "#F7F7F7 -/- RGB(247.247.247)"
+    _Colori_226.Tag = "#EFEFEF -/- RGB(239.239.239)"
+    _Colori_227.Tag = "#E1E1E1 -/- RGB(225.225.225)"
+    _Colori_228.Tag = "#D2D2D2 -/- RGB(210.210.210)"
+    _Colori_229.Tag = "#C0C0C0 -/- RGB(192.192.192)"
+    _Colori_230.Tag = "#B2B2B2 -/- RGB(178.178.178)"
+    _Colori_231.Tag = "#A2A2A2 -/- RGB(162.162.162)"
+    _Colori_232.Tag = "#8F8F8F -/- RGB(143.143.143)"
+    _Colori_233.Tag = "#808080 -/- RGB(128.128.128)"
+    _Colori_234.Tag = "#5F5F5F -/- RGB(95.95.95)"
     ' The text for swatches 235 to 240 ends with a trailing space. Any code that splits or
     ' compares this text sees that space.
-    _Colori_235.Tag = "#4F4F -/- RGB(79.79.79) "
-    _Colori_236.Tag = "#4040 -/- RGB(64.64.64) "
-    _Colori_237.Tag = "#2F2F -/- RGB(47.47.47) "
+    _Colori_235.Tag = "#4F4F4F -/- RGB(79.79.79) "
+    _Colori_236.Tag = "#404040 -/- RGB(64.64.64) "
+    _Colori_237.Tag = "#2F2F2F -/- RGB(47.47.47) "
     _Colori_238.Tag = "#000032 -/- RGB(0.0.50) "
-    _Colori_239.Tag = "#0000 -/- RGB(0.0.0) "
+    _Colori_239.Tag = "#000000 -/- RGB(0.0.0) "
     _Colori_240.Tag = "#FFFFFF -/- RGB(255.255.255) "
 
   End Sub

@@ -16,9 +16,19 @@ Public Class MyColoriTests
         Assert.Equal({"&#FF7300 -/- RGB(255.115.0)"}, File.ReadAllLines(Ini))
         ' The greys from 235 on carry a trailing space in their code.
         Form._Colori_236.PerformClick()
-        Assert.Equal("#4040 -/- RGB(64.64.64) ", Form.Label1.Text)
+        Assert.Equal("#404040 -/- RGB(64.64.64) ", Form.Label1.Text)
         Assert.Equal(Color.FromArgb(64, 64, 64).ToArgb(), Form.Label3.BackColor.ToArgb())
-        Assert.Equal({"&#4040 -/- RGB(64.64.64) "}, File.ReadAllLines(Ini))
+        Assert.Equal({"&#404040 -/- RGB(64.64.64) "}, File.ReadAllLines(Ini))
+        ' Each swatch's code names its own colour, the same in hex and in RGB, and no two swatches
+        ' share one.
+        Dim Codici As New HashSet(Of String)
+        For Indice As Short = 0 To 240
+            Form.Colori(Indice).PerformClick()
+            Dim Codice = Form.Label1.Text
+            Assert.True(Codici.Add(Codice), Codice & " repeats")
+            Assert.Equal(Form.Colori(Indice).BackColor.ToArgb(), ColorTranslator.FromHtml(Codice.Substring(0, 7)).ToArgb())
+            Assert.Equal(Form.Colori(Indice).BackColor.ToArgb(), Form.Label3.BackColor.ToArgb())
+        Next
     End Sub
 
     <Fact> Public Sub TheTwoRowsAreWrittenToTheLog()
