@@ -81,9 +81,10 @@ Partial Friend Class MyColori
         RedValue = 0
         GreenValue = 0
         On Error GoTo ErrorWriting
-        ' Output mode truncates the file. Each colour writes six lines in order: full text, name
-        ' part, check state, red, green, blue, with a star line between the two colours.
-        FileOpen(1, MyAppPath & "\INI\ColoreGriglia.ini", OpenMode.Output)
+        ' The rows go to a new file first, which takes the place of ColoreGriglia.ini only once both
+        ' are written. Each colour writes six lines in order: full text, name part, check state,
+        ' red, green, blue, with a star line between the two colours.
+        FileOpen(1, MyAppPath & "\INI\ColoreGriglia.tmp", OpenMode.Output)
 
         PrintLine(1, TextBox1.Text)
 
@@ -140,6 +141,7 @@ Partial Friend Class MyColori
         PrintLine(1, BlueValue)
 
         FileClose(1)
+        My.Computer.FileSystem.MoveFile(MyAppPath & "\INI\ColoreGriglia.tmp", MyAppPath & "\INI\ColoreGriglia.ini", True)
 
         MsgBox("Scrittura Log eseguita con successo", MsgBoxStyle.Information, "OK")
         Me.Close()

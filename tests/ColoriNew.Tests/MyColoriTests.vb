@@ -52,10 +52,13 @@ Public Class MyColoriTests
     End Sub
 
     <Fact> Public Sub ARowThatIsNoSwatchCodeEndsTheProgram()
+        File.WriteAllLines(Ini, {"&#F50000 -/- RGB(245.0.0)"})
         Dim Uscita = Esegui(Me)
         If Uscita IsNot Nothing Then
             Assert.Contains("KO: Qualcosa non ha funzionato nella scrittura del log", Uscita)
             Assert.DoesNotContain("still running", Uscita)
+            ' The saved file is left as it was.
+            Assert.Equal({"&#F50000 -/- RGB(245.0.0)"}, File.ReadAllLines(Ini))
             Return
         End If
         Dim Form = Finestra()
