@@ -190,11 +190,11 @@ Partial Class ColoriNewPuntaMouse
         End If
     End Sub
 
-    Private Sub ButtonUscita_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUscita.Click
+    Private Sub ButtonUscita_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         End
     End Sub
 
-    Private Sub ButtonAnnulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAnnulla.Click
+    Private Sub ButtonAnnulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         End
     End Sub
 
@@ -232,7 +232,8 @@ Partial Class ColoriNewPuntaMouse
 
     ''' <summary>
     ''' The button caption holds the search state. The first click changes it to "Stoppa" and starts
-    ''' the search. A click while the caption is "Stoppa" only puts the caption back and leaves.
+    ''' the search. A click while the caption is "Stoppa" puts the caption back, and the running
+    ''' search stops at its next step.
     ''' </summary>
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Dim Blu, L, R As Long
@@ -260,7 +261,9 @@ Partial Class ColoriNewPuntaMouse
 
 
                     TextBox9.Text = Blu
-                    If Panel1.BackColor = Label4.BackColor Then
+                    ' A second click has put the caption back: the search stops here.
+                    If Button9.Text <> "Stoppa" Then Exit Sub
+                    If System.Drawing.Color.FromArgb(R, L, Blu).ToArgb() = Label4.BackColor.ToArgb() Then
                         ' The text box values are converted back to numbers. RGB gives an OLE
                         ' colour value, which FromOle turns into a Color.
                         GroupBox1.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(Int(TextBox7.Text), Int(TextBox8.Text), Int(TextBox9.Text)))

@@ -123,24 +123,47 @@ Public Class ColoriNewPuntaMouseTests
         Solleva(Form.LinkLabel1, "LinkClicked", New LinkLabelLinkClickedEventArgs(Form.LinkLabel1.Links(0)))
     End Sub
 
-    <Fact> Public Sub SelezionaColoreEndsTheProgram()
+    <Fact> Public Sub SelezionaColoreClosesTheWindow()
         Dim Uscita = Esegui(Me)
         If Uscita IsNot Nothing Then
-            Assert.DoesNotContain("still running", Uscita)
+            Assert.Contains("still running", Uscita)
             Return
         End If
-        Finestra().ButtonUscita.PerformClick()
+        Dim Form = Finestra()
+        Form.ButtonUscita.PerformClick()
+        Assert.False(Form.Visible)
         Console.WriteLine("still running")
     End Sub
 
-    <Fact> Public Sub AnnullaEndsTheProgram()
+    <Fact> Public Sub AnnullaClosesTheWindow()
         Dim Uscita = Esegui(Me)
         If Uscita IsNot Nothing Then
-            Assert.DoesNotContain("still running", Uscita)
+            Assert.Contains("still running", Uscita)
             Return
         End If
-        Finestra().ButtonAnnulla.PerformClick()
+        Dim Form = Finestra()
+        Form.ButtonAnnulla.PerformClick()
+        Assert.False(Form.Visible)
         Console.WriteLine("still running")
+    End Sub
+
+    <Fact> Public Sub TrovaRgbFindsTheColourOfLabel4AndAClickStopsIt()
+        If Esegui(Me) IsNot Nothing Then Return
+        Dim Form = Finestra()
+        Form.Label4.BackColor = Color.FromArgb(255, 0, 50)
+        Solleva(Form.Button9, "Click", EventArgs.Empty)
+        Assert.Equal(Color.FromArgb(255, 0, 50).ToArgb(), Form.GroupBox1.BackColor.ToArgb())
+        ' The last colour of the search; a second click stops it long before.
+        Form.Label4.BackColor = Color.FromArgb(0, 255, 255)
+        Dim Ferma As New Timer With {.Interval = 500}
+        AddHandler Ferma.Tick, Sub()
+                                   Ferma.Stop()
+                                   Solleva(Form.Button9, "Click", EventArgs.Empty)
+                               End Sub
+        Ferma.Start()
+        Solleva(Form.Button9, "Click", EventArgs.Empty)
+        Assert.Equal("Trova RGB", Form.Button9.Text)
+        Assert.Equal(Color.FromArgb(255, 0, 50).ToArgb(), Form.GroupBox1.BackColor.ToArgb())
     End Sub
 
     <Fact> Public Sub SelectingBeforeAnyColourIsSampledWarnsAndCloses()
