@@ -292,10 +292,10 @@ Partial Class ColoriNewPuntaMouse
         Dim decColor As Object
         decColor = ""
         dbs = New ADODB.Connection
-        dbs.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0"
+        dbs.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=myCOlore.mdb"
         ' The database path is relative, so it resolves against the process's current directory,
         ' not the application folder.
-        dbs.Open("myCOlore.mdb")
+        dbs.Open()
         db = New ADODB.Recordset
         ' Empties the table first, so running this again does not add the same rows twice.
         db.Open("delete * FROM COlori", dbs, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
@@ -343,6 +343,8 @@ Partial Class ColoriNewPuntaMouse
                 Blocca = True
             Next L
         Next R
+        db.Close()
+        dbs.Close()
     End Sub
 
     ''' <summary>

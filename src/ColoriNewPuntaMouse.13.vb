@@ -16,9 +16,9 @@ Partial Class ColoriNewPuntaMouse
         Dim Sql = ""
         Dim cn As New ADODB.Connection  ' Variabile per la connessione.
         Dim rs As ADODB.Recordset        ' Variabile per il recordset.
-        cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0"
+        cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=myCOlore.mdb"
         ' The database name is relative, so it is looked up in the current working directory.
-        cn.Open("myCOlore.mdb")
+        cn.Open()
         rs = New ADODB.Recordset
         ' Apre il recordset dichiarato.
         rs.Open("Select * FROM COlori ORDER BY R, G", cn, CursorTypeEnum.adOpenStatic, LockTypeEnum.adLockOptimistic)
@@ -50,7 +50,7 @@ Partial Class ColoriNewPuntaMouse
         ' records, two rows close and three cells stay in an open row.
         Do While Not rs.EOF
             If JK = 1 Then PrintLine(1, "<tr> ")
-            PrintLine(1, "	<td width=""9%"" bgcolor=#""" & rs.Fields("hex").Value & """ align=" & """" & "center" & """" & ">" & rs.Fields("hex").Value & "</td> ")
+            PrintLine(1, "	<td width=""9%"" bgcolor=""#" & rs.Fields("hex").Value & """ align=" & """" & "center" & """" & ">" & rs.Fields("hex").Value & "</td> ")
             rs.MoveNext()
             JK = JK + 1
             If JK = 11 Then
@@ -90,7 +90,7 @@ Partial Class ColoriNewPuntaMouse
         PrintLine(1, "<table width=""90%"" align=""center""> ")
         Do While Not rs.EOF
             If JK = 1 Then PrintLine(1, "<tr> ")
-            PrintLine(1, "	<td width=""9%"" bgcolor=#""" & rs.Fields("html").Value & """ align=" & """" & "center" & """" & ">" & rs.Fields("html").Value & "</td> ")
+            PrintLine(1, "	<td width=""9%"" bgcolor=""#" & rs.Fields("html").Value & """ align=" & """" & "center" & """" & ">" & rs.Fields("html").Value & "</td> ")
             rs.MoveNext()
             JK = JK + 1
             If JK = 11 Then
@@ -102,6 +102,8 @@ Partial Class ColoriNewPuntaMouse
         PrintLine(1, "</body> ")
         PrintLine(1, "</html> ")
         FileClose(1)
+        rs.Close()
+        cn.Close()
 
         Shell("Explorer.exe ColoriHTML.HTML", AppWinStyle.MaximizedFocus)
     End Sub

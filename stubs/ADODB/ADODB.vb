@@ -20,24 +20,26 @@ Public Class Connection
     Friend Database As SqliteConnection
 
     ''' <summary>
-    ''' Opens the database named by the "data source=" part of the connection string; a text with
-    ''' no "=" in it is the data source itself.
+    ''' Opens the database named by the "data source=" part of the connection string; a text given
+    ''' to Open takes the place of the connection string, as in ADO.
     ''' </summary>
     Public Sub Open(Optional ByVal Testo As String = "")
+        If Testo <> "" Then ConnectionString = Testo
         Dim Origine As String = Nothing
-        If Testo <> "" AndAlso Not Testo.Contains("=") Then
-            Origine = Testo
-        Else
-            For Each Parte In If(Testo <> "", Testo, ConnectionString).Split(";"c)
-                Dim Coppia = Parte.Split(New Char() {"="c}, 2)
-                If Coppia.Length = 2 AndAlso Coppia(0).Trim().Equals("data source", StringComparison.OrdinalIgnoreCase) Then
-                    Origine = Coppia(1).Trim()
-                End If
-            Next
-        End If
+        For Each Parte In ConnectionString.Split(";"c)
+            Dim Coppia = Parte.Split(New Char() {"="c}, 2)
+            If Coppia.Length = 2 AndAlso Coppia(0).Trim().Equals("data source", StringComparison.OrdinalIgnoreCase) Then
+                Origine = Coppia(1).Trim()
+            End If
+        Next
+        If Origine Is Nothing Then Throw New ArgumentException("The connection string names no data source: " & ConnectionString)
         ' SQLite does not see MONO_IOMAP, so the Windows separators are turned here.
         Database = New SqliteConnection("Data Source=" & Origine.Replace("\", "/") & ";FailIfMissing=True")
         Database.Open()
+    End Sub
+
+    Public Sub Close()
+        Database.Close()
     End Sub
 End Class
 
@@ -113,6 +115,11 @@ Public Class Recordset
             Return New Field(If(Nuova, Righe(Posizione)), Indice)
         End Get
     End Property
+
+    ''' <summary>Lets the rows go; the recordset can be opened again.</summary>
+    Public Sub Close()
+        Righe = New List(Of Object())
+    End Sub
 
     Public Sub AddNew()
         ReDim Nuova(Colonne.Count - 1)

@@ -107,8 +107,8 @@ Public Class ColoriNewPuntaMouseTests
         Next
         For Each Pagina In {"ColoriHEX.HTML", "ColoriHTML.HTML"}
             Dim Testo = File.ReadAllText(Pagina)
-            Dim Celle = Regex.Matches(Testo, "bgcolor=#""(\w+)"" align=""center"">(\w+)</td>")
-            Assert.Equal(Attesi, Celle.Cast(Of Match).Select(Function(Cella) Cella.Groups(2).Value))
+            Dim Celle = Regex.Matches(Testo, "bgcolor=""#(\w+)"" align=""center"">\1</td>")
+            Assert.Equal(Attesi, Celle.Cast(Of Match).Select(Function(Cella) Cella.Groups(1).Value))
             Assert.Equal(Attesi.Count \ 10, Regex.Matches(Testo, "</tr>").Count)
         Next
     End Sub
