@@ -123,27 +123,17 @@ Public Class ColoriNewPuntaMouseTests
         Solleva(Form.LinkLabel1, "LinkClicked", New LinkLabelLinkClickedEventArgs(Form.LinkLabel1.Links(0)))
     End Sub
 
-    <Fact> Public Sub SelezionaColoreClosesTheWindow()
+    <Fact> Public Sub SelezionaColoreAndAnnullaCloseTheWindow()
         Dim Uscita = Esegui(Me)
         If Uscita IsNot Nothing Then
             Assert.Contains("still running", Uscita)
             Return
         End If
-        Dim Form = Finestra()
-        Form.ButtonUscita.PerformClick()
-        Assert.False(Form.Visible)
-        Console.WriteLine("still running")
-    End Sub
-
-    <Fact> Public Sub AnnullaClosesTheWindow()
-        Dim Uscita = Esegui(Me)
-        If Uscita IsNot Nothing Then
-            Assert.Contains("still running", Uscita)
-            Return
-        End If
-        Dim Form = Finestra()
-        Form.ButtonAnnulla.PerformClick()
-        Assert.False(Form.Visible)
+        For Each Pulsante As Func(Of ColoriNewPuntaMouse, Button) In {Function(F As ColoriNewPuntaMouse) F.ButtonUscita, Function(F As ColoriNewPuntaMouse) F.ButtonAnnulla}
+            Dim Form = Finestra()
+            Pulsante(Form).PerformClick()
+            Assert.False(Form.Visible)
+        Next
         Console.WriteLine("still running")
     End Sub
 
