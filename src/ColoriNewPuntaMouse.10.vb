@@ -25,8 +25,7 @@ Partial Friend Class ColoriNewPuntaMouse
         ' vbYesNo offers only Yes and No, with no Cancel, so MsgBox returns one of those two
         ' results here.
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        ' 6 is vbYes (MsgBoxResult.Yes). No returns 7 and takes the Else branch.
-        If I = 6 Then
+        If I = vbYes Then
             ' The swatch, not Button2, is passed on as sender, along with this click's EventArgs.
             ' The timer stays disabled on this path; only the No branch turns it back on.
             Call Button2_Click_1(sender, e)
@@ -48,7 +47,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_183.BackColor
         Me.BackColor = _Colori_183.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -67,7 +66,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_184.BackColor
         Me.BackColor = _Colori_184.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -86,7 +85,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_185.BackColor
         Me.BackColor = _Colori_185.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -105,7 +104,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_186.BackColor
         Me.BackColor = _Colori_186.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -124,7 +123,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_187.BackColor
         Me.BackColor = _Colori_187.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -143,7 +142,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_188.BackColor
         Me.BackColor = _Colori_188.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -162,7 +161,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_189.BackColor
         Me.BackColor = _Colori_189.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -181,7 +180,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_190.BackColor
         Me.BackColor = _Colori_190.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -200,7 +199,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_191.BackColor
         Me.BackColor = _Colori_191.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -219,7 +218,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_192.BackColor
         Me.BackColor = _Colori_192.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -238,7 +237,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_193.BackColor
         Me.BackColor = _Colori_193.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -257,7 +256,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_194.BackColor
         Me.BackColor = _Colori_194.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -276,7 +275,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_195.BackColor
         Me.BackColor = _Colori_195.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -295,7 +294,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_196.BackColor
         Me.BackColor = _Colori_196.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -314,7 +313,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_197.BackColor
         Me.BackColor = _Colori_197.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -333,7 +332,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_198.BackColor
         Me.BackColor = _Colori_198.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -352,7 +351,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_199.BackColor
         Me.BackColor = _Colori_199.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -371,7 +370,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_200.BackColor
         Me.BackColor = _Colori_200.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -390,7 +389,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_201.BackColor
         Me.BackColor = _Colori_201.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -409,7 +408,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_202.BackColor
         Me.BackColor = _Colori_202.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -428,7 +427,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_203.BackColor
         Me.BackColor = _Colori_203.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -447,7 +446,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_204.BackColor
         Me.BackColor = _Colori_204.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -466,7 +465,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_205.BackColor
         Me.BackColor = _Colori_205.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -485,7 +484,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_206.BackColor
         Me.BackColor = _Colori_206.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -504,7 +503,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_207.BackColor
         Me.BackColor = _Colori_207.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -523,7 +522,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_208.BackColor
         Me.BackColor = _Colori_208.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -542,7 +541,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_209.BackColor
         Me.BackColor = _Colori_209.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -561,7 +560,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_210.BackColor
         Me.BackColor = _Colori_210.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -580,7 +579,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_211.BackColor
         Me.BackColor = _Colori_211.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -599,7 +598,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_212.BackColor
         Me.BackColor = _Colori_212.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -618,7 +617,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_213.BackColor
         Me.BackColor = _Colori_213.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -637,7 +636,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_214.BackColor
         Me.BackColor = _Colori_214.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -656,7 +655,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_215.BackColor
         Me.BackColor = _Colori_215.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -675,7 +674,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_216.BackColor
         Me.BackColor = _Colori_216.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -694,7 +693,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_217.BackColor
         Me.BackColor = _Colori_217.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True

@@ -25,13 +25,11 @@ Partial Friend Class ColoriNewPuntaMouse
         ' set, because BackColor is an ambient property in Windows Forms.
         Me.BackColor = _Colori_218.BackColor
         ' The prompt reads GroupBox1.Text, so the assignment above must stay before this call.
-        ' Chr(13) & Chr(10) is a carriage return plus line feed, which puts that text on a second
-        ' line. The answer goes into the form-level I, which every swatch handler overwrites.
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        ' MsgBox returns a MsgBoxResult, and 6 is the value of MsgBoxResult.Yes, so this branch
-        ' runs only when Yes is pressed. A YesNo box has its close button disabled, so in practice
-        ' the Else branch means No.
-        If I = 6 Then
+        ' The answer goes into the form-level I, which every swatch handler overwrites.
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        ' This branch runs only when Yes is pressed. A YesNo box has its close button disabled, so
+        ' in practice the Else branch means No.
+        If I = vbYes Then
             ' The swatch, not Button2, is passed as sender, so anything in Button2_Click_1 that
             ' inspects sender sees the clicked swatch. The timer stays off on this path unless
             ' that handler turns it back on.
@@ -53,8 +51,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_219.BackColor
         Label8.BackColor = _Colori_219.BackColor
         Me.BackColor = _Colori_219.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -71,8 +69,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_220.BackColor
         Label8.BackColor = _Colori_220.BackColor
         Me.BackColor = _Colori_220.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -89,8 +87,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_221.BackColor
         Label8.BackColor = _Colori_221.BackColor
         Me.BackColor = _Colori_221.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -107,8 +105,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_222.BackColor
         Label8.BackColor = _Colori_222.BackColor
         Me.BackColor = _Colori_222.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -125,8 +123,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_223.BackColor
         Label8.BackColor = _Colori_223.BackColor
         Me.BackColor = _Colori_223.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -143,8 +141,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_224.BackColor
         Label8.BackColor = _Colori_224.BackColor
         Me.BackColor = _Colori_224.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -161,8 +159,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_225.BackColor
         Label8.BackColor = _Colori_225.BackColor
         Me.BackColor = _Colori_225.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -179,8 +177,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_226.BackColor
         Label8.BackColor = _Colori_226.BackColor
         Me.BackColor = _Colori_226.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -197,8 +195,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_227.BackColor
         Label8.BackColor = _Colori_227.BackColor
         Me.BackColor = _Colori_227.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -215,8 +213,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_228.BackColor
         Label8.BackColor = _Colori_228.BackColor
         Me.BackColor = _Colori_228.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -233,8 +231,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_229.BackColor
         Label8.BackColor = _Colori_229.BackColor
         Me.BackColor = _Colori_229.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -251,8 +249,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_230.BackColor
         Label8.BackColor = _Colori_230.BackColor
         Me.BackColor = _Colori_230.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -269,8 +267,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_231.BackColor
         Label8.BackColor = _Colori_231.BackColor
         Me.BackColor = _Colori_231.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -287,8 +285,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_232.BackColor
         Label8.BackColor = _Colori_232.BackColor
         Me.BackColor = _Colori_232.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -305,8 +303,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_233.BackColor
         Label8.BackColor = _Colori_233.BackColor
         Me.BackColor = _Colori_233.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -323,8 +321,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_234.BackColor
         Label8.BackColor = _Colori_234.BackColor
         Me.BackColor = _Colori_234.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -341,8 +339,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_235.BackColor
         Label8.BackColor = _Colori_235.BackColor
         Me.BackColor = _Colori_235.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -359,8 +357,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_236.BackColor
         Label8.BackColor = _Colori_236.BackColor
         Me.BackColor = _Colori_236.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -377,8 +375,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_237.BackColor
         Label8.BackColor = _Colori_237.BackColor
         Me.BackColor = _Colori_237.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -396,8 +394,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = sender.BackColor
         Label8.BackColor = sender.BackColor
         Me.BackColor = sender.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -415,8 +413,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Grigio_0.BackColor
         Label8.BackColor = _Grigio_0.BackColor
         Me.BackColor = _Grigio_0.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -433,8 +431,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Grigio_1.BackColor
         Label8.BackColor = _Grigio_1.BackColor
         Me.BackColor = _Grigio_1.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -451,8 +449,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Grigio_2.BackColor
         Label8.BackColor = _Grigio_2.BackColor
         Me.BackColor = _Grigio_2.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -469,8 +467,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Grigio_3.BackColor
         Label8.BackColor = _Grigio_3.BackColor
         Me.BackColor = _Grigio_3.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -487,8 +485,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Grigio_4.BackColor
         Label8.BackColor = _Grigio_4.BackColor
         Me.BackColor = _Grigio_4.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -505,8 +503,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Grigio_5.BackColor
         Label8.BackColor = _Grigio_5.BackColor
         Me.BackColor = _Grigio_5.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -523,8 +521,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Grigio_6.BackColor
         Label8.BackColor = _Grigio_6.BackColor
         Me.BackColor = _Grigio_6.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -541,8 +539,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Grigio_7.BackColor
         Label8.BackColor = _Grigio_7.BackColor
         Me.BackColor = _Grigio_7.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -559,8 +557,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Grigio_8.BackColor
         Label8.BackColor = _Grigio_8.BackColor
         Me.BackColor = _Grigio_8.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -577,8 +575,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Grigio_9.BackColor
         Label8.BackColor = _Grigio_9.BackColor
         Me.BackColor = _Grigio_9.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -595,8 +593,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Grigio_10.BackColor
         Label8.BackColor = _Grigio_10.BackColor
         Me.BackColor = _Grigio_10.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -613,8 +611,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Grigio_11.BackColor
         Label8.BackColor = _Grigio_11.BackColor
         Me.BackColor = _Grigio_11.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -631,8 +629,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Grigio_12.BackColor
         Label8.BackColor = _Grigio_12.BackColor
         Me.BackColor = _Grigio_12.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -649,8 +647,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Grigio_13.BackColor
         Label8.BackColor = _Grigio_13.BackColor
         Me.BackColor = _Grigio_13.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -667,8 +665,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Grigio_14.BackColor
         Label8.BackColor = _Grigio_14.BackColor
         Me.BackColor = _Grigio_14.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -685,8 +683,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Grigio_15.BackColor
         Label8.BackColor = _Grigio_15.BackColor
         Me.BackColor = _Grigio_15.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & Chr(13) & Chr(10) & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True

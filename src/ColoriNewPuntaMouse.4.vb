@@ -50,17 +50,15 @@ Partial Friend Class ColoriNewPuntaMouse
     End Sub
 
     Private Sub ColoriNew_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        ' 27 is the Escape key. It freezes the colour while sampling runs, and resumes sampling
-        ' when already frozen.
-        If Asc(e.KeyChar) = 27 Then
+        ' Escape freezes the colour while sampling runs, and resumes sampling when already frozen.
+        If Asc(e.KeyChar) = Keys.Escape Then
             If Tempo.Enabled = True Then
                 Button8.Text = "Sblocca"
                 ' The timer is stopped before the modal prompt, because ticks still fire while a
                 ' message box is open and would change the previewed colour.
                 Tempo.Enabled = False
-                ' 68 is Yes/No buttons (4) plus the information icon (64); 6 means Yes.
-                I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & Label3.Text, 68, "Colore selezionato")
-                If I = 6 Then
+                I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & Label3.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+                If I = vbYes Then
                     Button2_Click_1(sender, e)
                     ' Keeps sampling stopped after the selection has been handled.
                     Tempo.Enabled = False
@@ -121,8 +119,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_0.BackColor
         Label8.BackColor = _Colori_0.BackColor
         Me.BackColor = _Colori_0.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             ' Answering No resumes live sampling.
@@ -140,8 +138,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_1.BackColor
         Label8.BackColor = _Colori_1.BackColor
         Me.BackColor = _Colori_1.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True

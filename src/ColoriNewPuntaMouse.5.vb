@@ -21,12 +21,9 @@ Partial Class ColoriNewPuntaMouse
         ' The swatch color is copied to three labels and to the form itself. On No these preview
         ' colors and GroupBox1.Text are not reverted; only the timer is restarted.
         Me.BackColor = _Colori_2.BackColor
-        ' vbYesNo (4) + vbInformation (64) = 68, which gives a Yes/No box with the information
-        ' icon. A Yes/No box offers no Cancel, so the result can only be Yes or No.
+        ' A Yes/No box offers no Cancel, so the result can only be Yes or No.
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        ' 6 is the MsgBoxResult.Yes value, and No returns 7. Any answer other than Yes therefore
-        ' takes the Else branch.
-        If I = 6 Then
+        If I = vbYes Then
             ' sender here is the clicked swatch, not Button2. Button2_Click_1 receives the swatch
             ' and this click's EventArgs.
             Button2_Click_1(sender, e)
@@ -47,7 +44,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_3.BackColor
         Me.BackColor = _Colori_3.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -64,7 +61,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_4.BackColor
         Me.BackColor = _Colori_4.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -81,7 +78,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_5.BackColor
         Me.BackColor = _Colori_5.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -98,7 +95,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_6.BackColor
         Me.BackColor = _Colori_6.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -115,7 +112,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_7.BackColor
         Me.BackColor = _Colori_7.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -132,7 +129,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_8.BackColor
         Me.BackColor = _Colori_8.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -149,7 +146,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_9.BackColor
         Me.BackColor = _Colori_9.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -166,7 +163,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_10.BackColor
         Me.BackColor = _Colori_10.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -183,7 +180,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_11.BackColor
         Me.BackColor = _Colori_11.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -200,7 +197,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_12.BackColor
         Me.BackColor = _Colori_12.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -217,7 +214,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_13.BackColor
         Me.BackColor = _Colori_13.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -234,7 +231,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_14.BackColor
         Me.BackColor = _Colori_14.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -251,7 +248,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_15.BackColor
         Me.BackColor = _Colori_15.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -268,7 +265,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_16.BackColor
         Me.BackColor = _Colori_16.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -285,7 +282,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_17.BackColor
         Me.BackColor = _Colori_17.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -302,7 +299,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_18.BackColor
         Me.BackColor = _Colori_18.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -319,7 +316,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_19.BackColor
         Me.BackColor = _Colori_19.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -336,7 +333,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_20.BackColor
         Me.BackColor = _Colori_20.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -353,7 +350,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_21.BackColor
         Me.BackColor = _Colori_21.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -370,7 +367,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_22.BackColor
         Me.BackColor = _Colori_22.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -387,7 +384,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_23.BackColor
         Me.BackColor = _Colori_23.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -404,7 +401,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_24.BackColor
         Me.BackColor = _Colori_24.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -421,7 +418,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_25.BackColor
         Me.BackColor = _Colori_25.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -438,7 +435,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_26.BackColor
         Me.BackColor = _Colori_26.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -455,7 +452,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_27.BackColor
         Me.BackColor = _Colori_27.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -472,7 +469,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_28.BackColor
         Me.BackColor = _Colori_28.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -489,7 +486,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_29.BackColor
         Me.BackColor = _Colori_29.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -506,7 +503,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_30.BackColor
         Me.BackColor = _Colori_30.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -523,7 +520,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_31.BackColor
         Me.BackColor = _Colori_31.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -540,7 +537,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_32.BackColor
         Me.BackColor = _Colori_32.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -557,7 +554,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_33.BackColor
         Me.BackColor = _Colori_33.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -574,7 +571,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_34.BackColor
         Me.BackColor = _Colori_34.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -591,7 +588,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_35.BackColor
         Me.BackColor = _Colori_35.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -608,7 +605,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_36.BackColor
         Me.BackColor = _Colori_36.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -625,7 +622,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_37.BackColor
         Me.BackColor = _Colori_37.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True

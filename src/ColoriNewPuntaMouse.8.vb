@@ -22,11 +22,9 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_110.BackColor
         Label8.BackColor = _Colori_110.BackColor
         Me.BackColor = _Colori_110.BackColor
-        ' 68 is vbYesNo (4) plus vbInformation (64), which gives Yes and No buttons with the
-        ' information icon. MsgBox returns 6 for Yes and 7 for No.
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        ' Only 6 (Yes) confirms the choice, and any other result resumes the timer.
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        ' Only Yes confirms the choice, and any other result resumes the timer.
+        If I = vbYes Then
             ' The swatch's own sender and event args are passed on, so Button2_Click_1 receives
             ' the swatch as sender, not Button2. On this branch the handler leaves Tempo disabled.
             Button2_Click_1(sender, eventArgs)
@@ -47,8 +45,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_111.BackColor
         Label8.BackColor = _Colori_111.BackColor
         Me.BackColor = _Colori_111.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -65,8 +63,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_112.BackColor
         Label8.BackColor = _Colori_112.BackColor
         Me.BackColor = _Colori_112.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -83,8 +81,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_113.BackColor
         Label8.BackColor = _Colori_113.BackColor
         Me.BackColor = _Colori_113.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -101,8 +99,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_114.BackColor
         Label8.BackColor = _Colori_114.BackColor
         Me.BackColor = _Colori_114.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -119,8 +117,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_115.BackColor
         Label8.BackColor = _Colori_115.BackColor
         Me.BackColor = _Colori_115.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -137,8 +135,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_116.BackColor
         Label8.BackColor = _Colori_116.BackColor
         Me.BackColor = _Colori_116.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -155,8 +153,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_117.BackColor
         Label8.BackColor = _Colori_117.BackColor
         Me.BackColor = _Colori_117.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -173,8 +171,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_118.BackColor
         Label8.BackColor = _Colori_118.BackColor
         Me.BackColor = _Colori_118.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -191,8 +189,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_119.BackColor
         Label8.BackColor = _Colori_119.BackColor
         Me.BackColor = _Colori_119.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -209,8 +207,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_120.BackColor
         Label8.BackColor = _Colori_120.BackColor
         Me.BackColor = _Colori_120.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -227,8 +225,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_121.BackColor
         Label8.BackColor = _Colori_121.BackColor
         Me.BackColor = _Colori_121.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -245,8 +243,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_122.BackColor
         Label8.BackColor = _Colori_122.BackColor
         Me.BackColor = _Colori_122.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -263,8 +261,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_123.BackColor
         Label8.BackColor = _Colori_123.BackColor
         Me.BackColor = _Colori_123.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -281,8 +279,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_124.BackColor
         Label8.BackColor = _Colori_124.BackColor
         Me.BackColor = _Colori_124.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -299,8 +297,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_125.BackColor
         Label8.BackColor = _Colori_125.BackColor
         Me.BackColor = _Colori_125.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -317,8 +315,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_126.BackColor
         Label8.BackColor = _Colori_126.BackColor
         Me.BackColor = _Colori_126.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -335,8 +333,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_127.BackColor
         Label8.BackColor = _Colori_127.BackColor
         Me.BackColor = _Colori_127.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -353,8 +351,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_128.BackColor
         Label8.BackColor = _Colori_128.BackColor
         Me.BackColor = _Colori_128.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -371,8 +369,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_129.BackColor
         Label8.BackColor = _Colori_129.BackColor
         Me.BackColor = _Colori_129.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -389,8 +387,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_130.BackColor
         Label8.BackColor = _Colori_130.BackColor
         Me.BackColor = _Colori_130.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -407,8 +405,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_131.BackColor
         Label8.BackColor = _Colori_131.BackColor
         Me.BackColor = _Colori_131.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -425,8 +423,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_132.BackColor
         Label8.BackColor = _Colori_132.BackColor
         Me.BackColor = _Colori_132.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -443,8 +441,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_133.BackColor
         Label8.BackColor = _Colori_133.BackColor
         Me.BackColor = _Colori_133.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -461,8 +459,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_134.BackColor
         Label8.BackColor = _Colori_134.BackColor
         Me.BackColor = _Colori_134.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -479,8 +477,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_135.BackColor
         Label8.BackColor = _Colori_135.BackColor
         Me.BackColor = _Colori_135.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -497,8 +495,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_136.BackColor
         Label8.BackColor = _Colori_136.BackColor
         Me.BackColor = _Colori_136.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -515,8 +513,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_137.BackColor
         Label8.BackColor = _Colori_137.BackColor
         Me.BackColor = _Colori_137.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -533,8 +531,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_138.BackColor
         Label8.BackColor = _Colori_138.BackColor
         Me.BackColor = _Colori_138.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -551,8 +549,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_139.BackColor
         Label8.BackColor = _Colori_139.BackColor
         Me.BackColor = _Colori_139.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -569,8 +567,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_140.BackColor
         Label8.BackColor = _Colori_140.BackColor
         Me.BackColor = _Colori_140.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -587,8 +585,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_141.BackColor
         Label8.BackColor = _Colori_141.BackColor
         Me.BackColor = _Colori_141.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -605,8 +603,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_142.BackColor
         Label8.BackColor = _Colori_142.BackColor
         Me.BackColor = _Colori_142.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -623,8 +621,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_143.BackColor
         Label8.BackColor = _Colori_143.BackColor
         Me.BackColor = _Colori_143.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -641,8 +639,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_144.BackColor
         Label8.BackColor = _Colori_144.BackColor
         Me.BackColor = _Colori_144.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True
@@ -659,8 +657,8 @@ Partial Friend Class ColoriNewPuntaMouse
         Label6.BackColor = _Colori_145.BackColor
         Label8.BackColor = _Colori_145.BackColor
         Me.BackColor = _Colori_145.BackColor
-        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, 68, "Colore selezionato")
-        If I = 6 Then
+        I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
+        If I = vbYes Then
             Button2_Click_1(sender, eventArgs)
         Else
             Tempo.Enabled = True

@@ -23,9 +23,8 @@ Partial Class ColoriNewPuntaMouse
         ' MsgBox blocks until the user answers. The two style flags add into one value: Yes and No
         ' buttons plus the information icon.
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        ' 6 is the numeric value of MsgBoxResult.Yes, so this branch runs only for a Yes answer
-        ' and every other result falls to Else.
-        If I = 6 Then
+        ' This branch runs only for a Yes answer, and every other result falls to Else.
+        If I = vbYes Then
             ' The clicked swatch, not Button2, is passed on as sender, so Button2_Click_1 sees the
             ' swatch as the source of the event. The timer is not switched back on along this
             ' path.
@@ -48,7 +47,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_147.BackColor
         Me.BackColor = _Colori_147.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -66,7 +65,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_148.BackColor
         Me.BackColor = _Colori_148.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -84,7 +83,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_149.BackColor
         Me.BackColor = _Colori_149.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -102,7 +101,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_150.BackColor
         Me.BackColor = _Colori_150.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -120,7 +119,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_151.BackColor
         Me.BackColor = _Colori_151.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -138,7 +137,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_152.BackColor
         Me.BackColor = _Colori_152.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -156,7 +155,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_153.BackColor
         Me.BackColor = _Colori_153.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -174,7 +173,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_154.BackColor
         Me.BackColor = _Colori_154.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -192,7 +191,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_155.BackColor
         Me.BackColor = _Colori_155.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -210,7 +209,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_156.BackColor
         Me.BackColor = _Colori_156.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -228,7 +227,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_157.BackColor
         Me.BackColor = _Colori_157.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -246,7 +245,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_158.BackColor
         Me.BackColor = _Colori_158.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -264,7 +263,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_159.BackColor
         Me.BackColor = _Colori_159.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -282,7 +281,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_160.BackColor
         Me.BackColor = _Colori_160.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -300,7 +299,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_161.BackColor
         Me.BackColor = _Colori_161.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -318,7 +317,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_162.BackColor
         Me.BackColor = _Colori_162.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -336,7 +335,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_163.BackColor
         Me.BackColor = _Colori_163.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -354,7 +353,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_164.BackColor
         Me.BackColor = _Colori_164.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -372,7 +371,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_165.BackColor
         Me.BackColor = _Colori_165.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -390,7 +389,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_166.BackColor
         Me.BackColor = _Colori_166.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -408,7 +407,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_167.BackColor
         Me.BackColor = _Colori_167.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -426,7 +425,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_168.BackColor
         Me.BackColor = _Colori_168.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -444,7 +443,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_169.BackColor
         Me.BackColor = _Colori_169.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -462,7 +461,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_170.BackColor
         Me.BackColor = _Colori_170.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -480,7 +479,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_171.BackColor
         Me.BackColor = _Colori_171.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -498,7 +497,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_172.BackColor
         Me.BackColor = _Colori_172.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -516,7 +515,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_173.BackColor
         Me.BackColor = _Colori_173.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -534,7 +533,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_174.BackColor
         Me.BackColor = _Colori_174.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -552,7 +551,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_175.BackColor
         Me.BackColor = _Colori_175.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -570,7 +569,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_176.BackColor
         Me.BackColor = _Colori_176.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -588,7 +587,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_177.BackColor
         Me.BackColor = _Colori_177.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -606,7 +605,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_178.BackColor
         Me.BackColor = _Colori_178.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -624,7 +623,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_179.BackColor
         Me.BackColor = _Colori_179.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -642,7 +641,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_180.BackColor
         Me.BackColor = _Colori_180.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
@@ -661,7 +660,7 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = _Colori_181.BackColor
         Me.BackColor = _Colori_181.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
-        If I = 6 Then
+        If I = vbYes Then
             Call Button2_Click_1(sender, e)
         Else
             Tempo.Enabled = True
