@@ -26,9 +26,9 @@ Partial Friend Class ColoriNewPuntaMouse
         ' results here.
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            ' The swatch, not Button2, is passed on as sender, along with this click's EventArgs.
-            ' The timer stays disabled on this path; only the No branch turns it back on.
-            Call Button2_Click_1(sender, e)
+            ' The swatch, not ButtonUscita, is passed on as sender, along with this click's
+            ' EventArgs. The timer stays disabled on this path; only the No branch turns it back on.
+            Call ButtonUscita_Click(sender, e)
         Else
             ' Declining is the only way this handler re-enables the timer.
             Tempo.Enabled = True
@@ -48,7 +48,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_183.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -67,7 +67,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_184.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -86,7 +86,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_185.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -105,7 +105,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_186.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -124,7 +124,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_187.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -143,7 +143,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_188.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -162,7 +162,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_189.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -181,7 +181,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_190.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -200,7 +200,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_191.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -219,7 +219,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_192.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -238,7 +238,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_193.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -257,7 +257,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_194.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -276,7 +276,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_195.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -295,7 +295,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_196.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -314,7 +314,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_197.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -333,7 +333,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_198.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -352,7 +352,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_199.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -371,7 +371,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_200.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -390,7 +390,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_201.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -409,7 +409,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_202.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -428,7 +428,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_203.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -447,7 +447,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_204.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -466,7 +466,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_205.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -485,7 +485,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_206.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -504,7 +504,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_207.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -523,7 +523,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_208.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -542,7 +542,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_209.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -561,7 +561,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_210.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -580,7 +580,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_211.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -599,7 +599,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_212.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -618,7 +618,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_213.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -637,7 +637,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_214.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -656,7 +656,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_215.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -675,7 +675,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_216.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -694,7 +694,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_217.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If

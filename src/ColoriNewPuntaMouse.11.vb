@@ -30,10 +30,10 @@ Partial Friend Class ColoriNewPuntaMouse
         ' This branch runs only when Yes is pressed. A YesNo box has its close button disabled, so
         ' in practice the Else branch means No.
         If I = vbYes Then
-            ' The swatch, not Button2, is passed as sender, so anything in Button2_Click_1 that
-            ' inspects sender sees the clicked swatch. The timer stays off on this path unless
+            ' The swatch, not ButtonUscita, is passed as sender, so anything in ButtonUscita_Click
+            ' that inspects sender sees the clicked swatch. The timer stays off on this path unless
             ' that handler turns it back on.
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             ' Only the timer is resumed. The labels and the form keep the previewed colour until
             ' something else changes them.
@@ -53,7 +53,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_219.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -71,7 +71,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_220.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -89,7 +89,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_221.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -107,7 +107,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_222.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -125,7 +125,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_223.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -143,7 +143,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_224.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -161,7 +161,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_225.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -179,7 +179,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_226.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -197,7 +197,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_227.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -215,7 +215,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_228.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -233,7 +233,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_229.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -251,7 +251,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_230.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -269,7 +269,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_231.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -287,7 +287,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_232.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -305,7 +305,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_233.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -323,7 +323,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_234.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -341,7 +341,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_235.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -359,7 +359,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_236.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -377,7 +377,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_237.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -396,7 +396,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = sender.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -404,7 +404,7 @@ Partial Friend Class ColoriNewPuntaMouse
 
     ''' <summary>
     ''' Grey swatches go through the same steps as the colour swatches. The prompt and its title do
-    ''' not tell a grey apart from a colour, and Button2_Click_1 gets the grey swatch as sender.
+    ''' not tell a grey apart from a colour, and ButtonUscita_Click gets the grey swatch as sender.
     ''' </summary>
     Private Sub _Grigio_0_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _Grigio_0.Click
         GroupBox1.Text = Label3.Text
@@ -415,7 +415,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_0.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -433,7 +433,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_1.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -451,7 +451,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_2.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -469,7 +469,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_3.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -487,7 +487,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_4.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -505,7 +505,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_5.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -523,7 +523,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_6.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -541,7 +541,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_7.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -559,7 +559,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_8.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -577,7 +577,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_9.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -595,7 +595,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_10.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -613,7 +613,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_11.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -631,7 +631,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_12.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -649,7 +649,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_13.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -667,7 +667,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_14.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -685,7 +685,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_15.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If

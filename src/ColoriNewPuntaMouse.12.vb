@@ -19,7 +19,7 @@ Partial Class ColoriNewPuntaMouse
         If I = vbYes Then
             ' Confirming goes through the same path as the exit button, which checks that a colour
             ' was selected.
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -36,7 +36,7 @@ Partial Class ColoriNewPuntaMouse
 
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -52,7 +52,7 @@ Partial Class ColoriNewPuntaMouse
 
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
 
             Tempo.Enabled = True
@@ -70,7 +70,7 @@ Partial Class ColoriNewPuntaMouse
 
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -85,7 +85,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_20.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -100,7 +100,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_21.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -115,7 +115,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_22.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -131,7 +131,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_23.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -147,20 +147,20 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Grigio_24.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
 
             Tempo.Enabled = True
         End If
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonUscita.Click
+    Private Sub ButtonUscita_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonUscita.Click
         Tempo.Enabled = False
 
         ' Empty Label3 text counts as no colour selected.
         If Len(Label3.Text) = 0 Then
             MsgBox("Attenzione non hai selezionati nessun Colore", MsgBoxStyle.Information, "Nessun colore selezionato")
-            Button3_Click(sender, e)
+            ButtonAnnulla_Click(sender, e)
             Tempo.Enabled = True
         Else
             Me.Close()
@@ -168,7 +168,7 @@ Partial Class ColoriNewPuntaMouse
         End If
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonAnnulla.Click
+    Private Sub ButtonAnnulla_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonAnnulla.Click
         ' Cancelling leaves MyColor empty.
         MyColor = ""
         Me.Close()
@@ -182,20 +182,12 @@ Partial Class ColoriNewPuntaMouse
         Tempo.Enabled = False
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
 
         Else
             Tempo.Enabled = True
 
         End If
-    End Sub
-
-    Private Sub ButtonUscita_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        End
-    End Sub
-
-    Private Sub ButtonAnnulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        End
     End Sub
 
     ''' <summary>
@@ -217,7 +209,7 @@ Partial Class ColoriNewPuntaMouse
             PrintLine(1, "")
             PrintLine(1, "        I = MsgBox(""Vuoi selezionare questo colore"" & vbCrLf &   GroupBox1.Text , MsgBoxStyle.Information + MsgBoxStyle.YesNo, ""Colore selezionato"") ")
             PrintLine(1, "        If I = vbYes Then ")
-            PrintLine(1, "            Button2_Click_1(sender, e) ")
+            PrintLine(1, "            ButtonUscita_Click(sender, e) ")
             PrintLine(1, "        Else ")
             PrintLine(1, "            Tempo.enabled = True ")
             PrintLine(1, "        End If ")

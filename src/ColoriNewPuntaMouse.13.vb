@@ -128,11 +128,11 @@ Partial Class ColoriNewPuntaMouse
         Label8.BackColor = Button13.BackColor
         Me.BackColor = Button13.BackColor
         ' Tempo stays stopped while the question is open. Only No restarts it, and Yes passes
-        ' control to Button2_Click_1 with it still stopped.
+        ' control to ButtonUscita_Click with it still stopped.
         Tempo.Enabled = False
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & Label3.Text, MsgBoxStyle.Information + vbYesNo, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If

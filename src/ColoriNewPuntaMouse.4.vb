@@ -49,7 +49,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Rs.Open("Select * from Colori order by HEX", DbConn, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
     End Sub
 
-    Private Sub ColoriNew_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub ColoriNewPuntaMouse_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' Escape freezes the colour while sampling runs, and resumes sampling when already frozen.
         If Asc(e.KeyChar) = Keys.Escape Then
             If Tempo.Enabled = True Then
@@ -59,7 +59,7 @@ Partial Friend Class ColoriNewPuntaMouse
                 Tempo.Enabled = False
                 I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & Label3.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
                 If I = vbYes Then
-                    Button2_Click_1(sender, e)
+                    ButtonUscita_Click(sender, e)
                     ' Keeps sampling stopped after the selection has been handled.
                     Tempo.Enabled = False
                 Else
@@ -72,14 +72,14 @@ Partial Friend Class ColoriNewPuntaMouse
         End If
     End Sub
 
-    Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub ColoriNewPuntaMouse_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         ApriDb()
         ' The screen DC is fetched once here and reused on every tick; it is released when the
         ' form closes.
         ScreenDC = GetDC(0)
     End Sub
 
-    Private Sub Form1_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub ColoriNewPuntaMouse_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Dim Success As Long
         ' Every GetDC needs a matching ReleaseDC on the same window handle, here 0 for the screen.
         Success = ReleaseDC(0, ScreenDC)
@@ -121,7 +121,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_0.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             ' Answering No resumes live sampling.
             Tempo.Enabled = True
@@ -140,7 +140,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_1.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If

@@ -12,7 +12,7 @@ Partial Class ColoriNewPuntaMouse
         ' holds at that moment.
         GroupBox1.Text = Label3.Text
         ' The timer is stopped before the preview and the modal prompt. While the dialog is open,
-        ' Tempo cannot fire and act on the form. On Yes it is left disabled when Button2_Click_1
+        ' Tempo cannot fire and act on the form. On Yes it is left disabled when ButtonUscita_Click
         ' runs.
         Tempo.Enabled = False
         Label4.BackColor = _Colori_2.BackColor
@@ -24,9 +24,9 @@ Partial Class ColoriNewPuntaMouse
         ' A Yes/No box offers no Cancel, so the result can only be Yes or No.
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            ' sender here is the clicked swatch, not Button2. Button2_Click_1 receives the swatch
-            ' and this click's EventArgs.
-            Button2_Click_1(sender, e)
+            ' sender here is the clicked swatch, not ButtonUscita. ButtonUscita_Click receives the
+            ' swatch and this click's EventArgs.
+            ButtonUscita_Click(sender, e)
         Else
             ' The timer is only re-enabled on No. Every path that reaches the prompt leaves Tempo
             ' in a known state: off after Yes, on after No.
@@ -45,7 +45,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_3.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -62,7 +62,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_4.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -79,7 +79,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_5.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -96,7 +96,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_6.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -113,7 +113,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_7.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -130,7 +130,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_8.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -147,7 +147,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_9.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -164,7 +164,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_10.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -181,7 +181,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_11.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -198,7 +198,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_12.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -215,7 +215,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_13.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -232,7 +232,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_14.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -249,7 +249,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_15.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -266,7 +266,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_16.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -283,7 +283,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_17.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -300,7 +300,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_18.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -317,7 +317,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_19.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -334,7 +334,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_20.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -351,7 +351,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_21.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -368,7 +368,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_22.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -385,7 +385,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_23.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -402,7 +402,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_24.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -419,7 +419,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_25.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -436,7 +436,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_26.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -453,7 +453,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_27.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -470,7 +470,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_28.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -487,7 +487,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_29.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -504,7 +504,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_30.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -521,7 +521,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_31.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -538,7 +538,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_32.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -555,7 +555,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_33.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -572,7 +572,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_34.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -589,7 +589,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_35.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -606,7 +606,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_36.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -623,7 +623,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_37.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If

@@ -24,9 +24,9 @@ Partial Class ColoriNewPuntaMouse
         ' Only Yes accepts. With the YesNo style the only other answer is No, which takes the Else
         ' branch.
         If I = MsgBoxResult.Yes Then
-            ' Accepting goes through the same routine as Button2. The clicked swatch, not Button2,
-            ' is passed on as sender.
-            Button2_Click_1(sender, e)
+            ' Accepting goes through the same routine as ButtonUscita. The clicked swatch, not
+            ' ButtonUscita, is passed on as sender.
+            ButtonUscita_Click(sender, e)
         Else
             ' No restarts Tempo but leaves Label4, Label6, Label8 and the form in the swatch
             ' color. Nothing here puts the earlier colors back.
@@ -46,7 +46,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_39.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -64,7 +64,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_40.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -82,7 +82,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_41.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -100,7 +100,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_42.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -118,7 +118,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_43.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -136,7 +136,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_44.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -154,7 +154,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_45.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -172,7 +172,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_46.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -190,7 +190,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_47.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -208,7 +208,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_48.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -226,7 +226,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_49.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -244,7 +244,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_50.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -262,7 +262,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_51.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -280,7 +280,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_52.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -298,7 +298,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_53.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -316,7 +316,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_54.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -334,7 +334,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_55.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -352,7 +352,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_56.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -370,7 +370,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_57.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -388,7 +388,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_58.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -406,7 +406,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_59.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -424,7 +424,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_60.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -442,7 +442,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_61.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -460,7 +460,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_62.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -478,7 +478,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_63.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -496,7 +496,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_64.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -514,7 +514,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_65.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -532,7 +532,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_66.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -550,7 +550,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_67.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -568,7 +568,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_68.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -586,7 +586,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_69.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -604,7 +604,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_70.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -622,7 +622,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_71.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -640,7 +640,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_72.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -658,7 +658,7 @@ Partial Class ColoriNewPuntaMouse
         BackColor = _Colori_73.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbNewLine & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = MsgBoxResult.Yes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If

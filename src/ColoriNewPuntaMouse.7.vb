@@ -29,9 +29,9 @@ Partial Class ColoriNewPuntaMouse
         ' the order of the two branches does not depend on which button is the default.
         If I = vbYes Then
             ' The swatch that was clicked is passed on as sender, together with this click's
-            ' EventArgs. So Button2_Click_1 receives the swatch, not Button2, as its sender. It
-            ' runs while the timer is still disabled.
-            Button2_Click_1(sender, e)
+            ' EventArgs. So ButtonUscita_Click receives the swatch, not ButtonUscita, as its sender.
+            ' It runs while the timer is still disabled.
+            ButtonUscita_Click(sender, e)
         Else
             ' Any answer other than Yes comes here. Only the timer is restarted. The three labels,
             ' the form background and GroupBox1.Text keep the colour and text set above.
@@ -56,8 +56,8 @@ Partial Class ColoriNewPuntaMouse
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
             ' Applying the choice happens inside this click handler. Any exception thrown by
-            ' Button2_Click_1 comes back through here, and the timer stays disabled.
-            Button2_Click_1(sender, e)
+            ' ButtonUscita_Click comes back through here, and the timer stays disabled.
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -80,7 +80,7 @@ Partial Class ColoriNewPuntaMouse
         ' carriage return plus line feed, which puts them on two separate lines.
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -100,7 +100,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_77.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -115,7 +115,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_78.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -131,7 +131,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_79.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -153,7 +153,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_80.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -169,7 +169,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_81.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -185,7 +185,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_82.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -201,7 +201,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_83.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -216,7 +216,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_84.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -232,7 +232,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_85.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -248,7 +248,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_86.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -263,7 +263,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_87.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -281,7 +281,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_88.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -296,7 +296,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_89.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -312,7 +312,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_90.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -328,7 +328,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_91.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -344,7 +344,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_92.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -360,7 +360,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_93.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -376,7 +376,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_94.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -392,7 +392,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_95.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -408,7 +408,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_96.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -424,7 +424,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_97.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -440,7 +440,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_98.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -456,7 +456,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_99.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -478,7 +478,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_100.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -494,7 +494,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_101.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -510,7 +510,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_102.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -526,7 +526,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_103.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -542,7 +542,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_104.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -558,7 +558,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_105.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -574,7 +574,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_106.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -590,7 +590,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_107.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -606,7 +606,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_108.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, e)
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -631,8 +631,8 @@ Partial Class ColoriNewPuntaMouse
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, vbYesNo + vbInformation, "Colore selezionato")
         If I = vbYes Then
             ' As in every handler, the confirm action gets this swatch as sender. Code that reads
-            ' sender there sees _Colori_109 and not Button2.
-            Button2_Click_1(sender, e)
+            ' sender there sees _Colori_109 and not ButtonUscita.
+            ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If

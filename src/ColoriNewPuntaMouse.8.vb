@@ -25,9 +25,10 @@ Partial Friend Class ColoriNewPuntaMouse
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         ' Only Yes confirms the choice, and any other result resumes the timer.
         If I = vbYes Then
-            ' The swatch's own sender and event args are passed on, so Button2_Click_1 receives
-            ' the swatch as sender, not Button2. On this branch the handler leaves Tempo disabled.
-            Button2_Click_1(sender, eventArgs)
+            ' The swatch's own sender and event args are passed on, so ButtonUscita_Click receives
+            ' the swatch as sender, not ButtonUscita. On this branch the handler leaves Tempo
+            ' disabled.
+            ButtonUscita_Click(sender, eventArgs)
         Else
             ' The timer is restarted only after a No, so it stays off for as long as the question
             ' is open.
@@ -47,7 +48,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_111.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -65,7 +66,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_112.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -83,7 +84,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_113.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -101,7 +102,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_114.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -119,7 +120,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_115.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -137,7 +138,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_116.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -155,7 +156,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_117.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -173,7 +174,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_118.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -191,7 +192,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_119.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -209,7 +210,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_120.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -227,7 +228,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_121.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -245,7 +246,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_122.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -263,7 +264,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_123.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -281,7 +282,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_124.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -299,7 +300,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_125.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -317,7 +318,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_126.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -335,7 +336,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_127.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -353,7 +354,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_128.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -371,7 +372,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_129.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -389,7 +390,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_130.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -407,7 +408,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_131.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -425,7 +426,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_132.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -443,7 +444,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_133.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -461,7 +462,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_134.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -479,7 +480,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_135.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -497,7 +498,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_136.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -515,7 +516,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_137.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -533,7 +534,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_138.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -551,7 +552,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_139.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -569,7 +570,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_140.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -587,7 +588,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_141.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -605,7 +606,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_142.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -623,7 +624,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_143.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -641,7 +642,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_144.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If
@@ -659,7 +660,7 @@ Partial Friend Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_145.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Colore selezionato")
         If I = vbYes Then
-            Button2_Click_1(sender, eventArgs)
+            ButtonUscita_Click(sender, eventArgs)
         Else
             Tempo.Enabled = True
         End If

@@ -25,10 +25,10 @@ Partial Class ColoriNewPuntaMouse
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         ' This branch runs only for a Yes answer, and every other result falls to Else.
         If I = vbYes Then
-            ' The clicked swatch, not Button2, is passed on as sender, so Button2_Click_1 sees the
-            ' swatch as the source of the event. The timer is not switched back on along this
-            ' path.
-            Call Button2_Click_1(sender, e)
+            ' The clicked swatch, not ButtonUscita, is passed on as sender, so ButtonUscita_Click
+            ' sees the swatch as the source of the event. The timer is not switched back on along
+            ' this path.
+            Call ButtonUscita_Click(sender, e)
         Else
             ' A No answer only restarts the timer. The caption and the preview colors set above
             ' are left as they are.
@@ -48,7 +48,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_147.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -66,7 +66,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_148.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -84,7 +84,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_149.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -102,7 +102,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_150.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -120,7 +120,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_151.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -138,7 +138,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_152.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -156,7 +156,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_153.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -174,7 +174,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_154.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -192,7 +192,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_155.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -210,7 +210,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_156.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -228,7 +228,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_157.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -246,7 +246,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_158.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -264,7 +264,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_159.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -282,7 +282,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_160.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -300,7 +300,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_161.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -318,7 +318,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_162.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -336,7 +336,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_163.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -354,7 +354,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_164.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -372,7 +372,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_165.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -390,7 +390,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_166.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -408,7 +408,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_167.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -426,7 +426,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_168.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -444,7 +444,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_169.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -462,7 +462,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_170.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -480,7 +480,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_171.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -498,7 +498,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_172.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -516,7 +516,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_173.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -534,7 +534,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_174.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -552,7 +552,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_175.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -570,7 +570,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_176.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -588,7 +588,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_177.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -606,7 +606,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_178.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -624,7 +624,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_179.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -642,7 +642,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_180.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
@@ -661,7 +661,7 @@ Partial Class ColoriNewPuntaMouse
         Me.BackColor = _Colori_181.BackColor
         I = MsgBox("Vuoi selezionare questo colore" & vbCrLf & GroupBox1.Text, MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Colore selezionato")
         If I = vbYes Then
-            Call Button2_Click_1(sender, e)
+            Call ButtonUscita_Click(sender, e)
         Else
             Tempo.Enabled = True
         End If
