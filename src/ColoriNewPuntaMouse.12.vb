@@ -228,7 +228,7 @@ Partial Class ColoriNewPuntaMouse
     ''' search stops at its next step.
     ''' </summary>
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        Dim Blu, L, R As Long
+        Dim Blu, G, R As Long
         If Button9.Text = "Trova RGB" Then
             Button9.Text = "Stoppa"
         Else
@@ -245,8 +245,8 @@ Partial Class ColoriNewPuntaMouse
             ' DoEvents repaints the text boxes and lets other clicks be handled while the loop
             ' runs.
             Application.DoEvents()
-            For L = 0 To 255
-                TextBox8.Text = L
+            For G = 0 To 255
+                TextBox8.Text = G
                 Application.DoEvents()
                 For Blu = 0 To 255
                     Application.DoEvents()
@@ -255,7 +255,7 @@ Partial Class ColoriNewPuntaMouse
                     TextBox9.Text = Blu
                     ' A second click has put the caption back: the search stops here.
                     If Button9.Text <> "Stoppa" Then Exit Sub
-                    If System.Drawing.Color.FromArgb(R, L, Blu).ToArgb() = Label4.BackColor.ToArgb() Then
+                    If System.Drawing.Color.FromArgb(R, G, Blu).ToArgb() = Label4.BackColor.ToArgb() Then
                         ' The text box values are converted back to numbers. RGB gives an OLE
                         ' colour value, which FromOle turns into a Color.
                         GroupBox1.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(Int(TextBox7.Text), Int(TextBox8.Text), Int(TextBox9.Text)))
@@ -264,7 +264,7 @@ Partial Class ColoriNewPuntaMouse
                         Exit Sub
                     End If
                 Next Blu
-            Next L
+            Next G
         Next R
     End Sub
 
@@ -276,13 +276,11 @@ Partial Class ColoriNewPuntaMouse
         Tempo.Enabled = False
 
         Cursor.Current = Cursors.WaitCursor
-        Dim Conta, L, R As Long
-        Dim I2 As Long = 1
+        Dim Conta, G, R As Long
         Dim dbs As ADODB.Connection
         Dim db As ADODB.Recordset
-        Dim B, G, H As String
-        Dim decColor As Object
-        decColor = ""
+        Dim EsaBlu, EsaRosso, EsaVerde As String
+        Dim htmlColor As String
         dbs = New ADODB.Connection
         dbs.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=myCOlore.mdb"
         ' The database path is relative, so it resolves against the process's current directory,
@@ -296,8 +294,8 @@ Partial Class ColoriNewPuntaMouse
         For R = 255 To 0 Step -1
             TextBox7.Text = R
             Application.DoEvents()
-            For L = 0 To 255
-                TextBox8.Text = L
+            For G = 0 To 255
+                TextBox8.Text = G
                 Application.DoEvents()
                 Application.DoEvents()
 
@@ -306,14 +304,13 @@ Partial Class ColoriNewPuntaMouse
                 TextBox9.Text = 0
                 'Calcolo dei colori
                 If Len(TextBox7.Text) > 0 Then
-                    ' G holds the hex of TextBox7 (red) and H holds the hex of TextBox8 (green).
-                    ' Each is padded to two digits, so 10 becomes "A" and then "0A".
-                    G = Hex(Int(TextBox7.Text))
-                    If Len(G) < 2 Then G = "0" & G
-                    H = Hex(Int(TextBox8.Text))
-                    If Len(H) < 2 Then H = "0" & H
-                    B = Hex(Int(TextBox9.Text))
-                    If Len(B) < 2 Then B = "0" & B
+                    ' Each channel's hex is padded to two digits, so 10 becomes "A" and then "0A".
+                    EsaRosso = Hex(Int(TextBox7.Text))
+                    If Len(EsaRosso) < 2 Then EsaRosso = "0" & EsaRosso
+                    EsaVerde = Hex(Int(TextBox8.Text))
+                    If Len(EsaVerde) < 2 Then EsaVerde = "0" & EsaVerde
+                    EsaBlu = Hex(Int(TextBox9.Text))
+                    If Len(EsaBlu) < 2 Then EsaBlu = "0" & EsaBlu
                 End If
                 db.AddNew()
                 db.Fields("R").Value = (TextBox7.Text)
@@ -321,19 +318,19 @@ Partial Class ColoriNewPuntaMouse
                 db.Fields("B").Value = (TextBox9.Text)
                 ' For R=255, G=10, B=0 this stores "FF0A00". The html field below gets the same
                 ' digits from Dec2HexColor.
-                db.Fields("hex").Value = G & H & B
-                Label3.Text = "#" & G & H & B
-                decColor = Dec2HexColor(RGB(Int(TextBox7.Text), Int(TextBox8.Text), Int(TextBox9.Text)))
+                db.Fields("hex").Value = EsaRosso & EsaVerde & EsaBlu
+                Label3.Text = "#" & EsaRosso & EsaVerde & EsaBlu
+                htmlColor = Dec2HexColor(RGB(Int(TextBox7.Text), Int(TextBox8.Text), Int(TextBox9.Text)))
                 ' Drops the leading "#". A length of 10 is longer than what remains, so the rest
                 ' of the string is taken.
-                decColor = Mid(decColor, 2, 10)
-                db.Fields("html").Value = (decColor)
+                htmlColor = Mid(htmlColor, 2, 10)
+                db.Fields("html").Value = (htmlColor)
                 db.Update()
-                Label8.Text = "HTML #" & decColor
+                Label8.Text = "HTML #" & htmlColor
 
                 Conta = Conta + 1
                 Blocca = True
-            Next L
+            Next G
         Next R
         db.Close()
         dbs.Close()

@@ -13,7 +13,6 @@ Partial Class ColoriNewPuntaMouse
     ''' each opened in Explorer once finished.
     ''' </summary>
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
-        Dim Sql = ""
         Dim cn As New ADODB.Connection  ' Variabile per la connessione.
         Dim rs As ADODB.Recordset        ' Variabile per il recordset.
         cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=myCOlore.mdb"
@@ -40,21 +39,21 @@ Partial Class ColoriNewPuntaMouse
         PrintLine(1, "<body > ")
         PrintLine(1, "<H1 Align=""Center""> VALORI HEX</H1> <BR><BR>")
 
-        Dim JK As Long
+        Dim Colonna As Long
         PrintLine(1, "<table width=""90%"" align=""center""> ")
-        JK = 1
+        Colonna = 1
         rs.MoveFirst()
         PrintLine(1, "<table width=""90%"" align=""center""> ")
 
-        ' JK counts the cells in the current row, with ten cells per row and then </tr>. With 23
-        ' records, two rows close and three cells stay in an open row.
+        ' Colonna counts the cells in the current row, with ten cells per row and then </tr>. With
+        ' 23 records, two rows close and three cells stay in an open row.
         Do While Not rs.EOF
-            If JK = 1 Then PrintLine(1, "<tr> ")
+            If Colonna = 1 Then PrintLine(1, "<tr> ")
             PrintLine(1, "	<td width=""9%"" bgcolor=""#" & rs.Fields("hex").Value & """ align=" & """" & "center" & """" & ">" & rs.Fields("hex").Value & "</td> ")
             rs.MoveNext()
-            JK = JK + 1
-            If JK = 11 Then
-                JK = 1
+            Colonna = Colonna + 1
+            If Colonna = 11 Then
+                Colonna = 1
                 PrintLine(1, "</tr> ")
             End If
         Loop
@@ -83,18 +82,18 @@ Partial Class ColoriNewPuntaMouse
 
 
         PrintLine(1, "<table width=""90%"" align=""center""> ")
-        JK = 1
+        Colonna = 1
         ' The first loop left the cursor at EOF, and the static cursor lets it rewind for the
         ' second pass.
         rs.MoveFirst()
         PrintLine(1, "<table width=""90%"" align=""center""> ")
         Do While Not rs.EOF
-            If JK = 1 Then PrintLine(1, "<tr> ")
+            If Colonna = 1 Then PrintLine(1, "<tr> ")
             PrintLine(1, "	<td width=""9%"" bgcolor=""#" & rs.Fields("html").Value & """ align=" & """" & "center" & """" & ">" & rs.Fields("html").Value & "</td> ")
             rs.MoveNext()
-            JK = JK + 1
-            If JK = 11 Then
-                JK = 1
+            Colonna = Colonna + 1
+            If Colonna = 11 Then
+                Colonna = 1
                 PrintLine(1, "</tr> ")
             End If
         Loop

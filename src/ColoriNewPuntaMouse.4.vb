@@ -80,9 +80,8 @@ Partial Friend Class ColoriNewPuntaMouse
     End Sub
 
     Private Sub ColoriNewPuntaMouse_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Dim Success As Long
         ' Every GetDC needs a matching ReleaseDC on the same window handle, here 0 for the screen.
-        Success = ReleaseDC(0, ScreenDC)
+        ReleaseDC(0, ScreenDC)
     End Sub
 
     Private Sub Tempo_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Tempo.Tick

@@ -47,26 +47,26 @@ Partial Friend Class MyColori
         Label1.Text = Colori(index).Tag
 
         Dim Stringa As String
-        Dim PrimaParentesi As String
+        Dim Posizione As Integer
         Rosso = 0
         Verde = 0
         Blue = 0
 
         ' Tag is expected to end with "(R.G.B)"; for example "...(12.34.56)" yields red 12, green
         ' 34, blue 56.
-        PrimaParentesi = CStr(InStr(Colori(index).Tag, "(", CompareMethod.Binary))
+        Posizione = InStr(Colori(index).Tag, "(", CompareMethod.Binary)
 
-        Stringa = Mid(Colori(index).Tag, PrimaParentesi + 1, Len(Colori(index).Tag))
+        Stringa = Mid(Colori(index).Tag, Posizione + 1, Len(Colori(index).Tag))
         ' This drops the last character, which is taken to be the closing parenthesis.
         Stringa = Mid(Stringa, 1, Len(Stringa) - 1)
-        PrimaParentesi = CStr(InStr(Stringa, ".", CompareMethod.Binary))
-        Rosso = CLng(Mid(Stringa, 1, PrimaParentesi - 1))
-        Stringa = Mid(Stringa, PrimaParentesi + 1, Len(Stringa))
+        Posizione = InStr(Stringa, ".", CompareMethod.Binary)
+        Rosso = CLng(Mid(Stringa, 1, Posizione - 1))
+        Stringa = Mid(Stringa, Posizione + 1, Len(Stringa))
         Stringa = Replace(Stringa, ")", "")
-        PrimaParentesi = CStr(InStr(Stringa, ".", CompareMethod.Binary))
-        Verde = CLng(Mid(Stringa, 1, PrimaParentesi - 1))
+        Posizione = InStr(Stringa, ".", CompareMethod.Binary)
+        Verde = CLng(Mid(Stringa, 1, Posizione - 1))
         ' Blue is everything after the second dot, up to 5 characters.
-        Blue = CLng(Mid(Stringa, PrimaParentesi + 1, 5))
+        Blue = CLng(Mid(Stringa, Posizione + 1, 5))
 
 
         ' CByte raises an error for any part outside 0 to 255, and On Error Resume Next then skips
