@@ -3,8 +3,6 @@ Imports ADODB
 Partial Friend Class ColoriNewPuntaMouse
     Inherits System.Windows.Forms.Form
 
-#Region ":"
-
     'Cliccato Colori fisso
     Private Sub _Colori_182_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Colori_182.Click
         ' Handler for the _Colori_182 swatch; each handler below repeats these steps for its own
@@ -700,7 +698,5 @@ Partial Friend Class ColoriNewPuntaMouse
         End If
 
     End Sub
-
-#End Region
 
 End Class

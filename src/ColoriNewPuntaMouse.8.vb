@@ -1,6 +1,5 @@
 Partial Friend Class ColoriNewPuntaMouse
     Inherits System.Windows.Forms.Form
-#Region "ColoriNewMouse.vb"
 
     ''' <summary>
     ''' Handles a click on swatch _Colori_110. The handlers for _Colori_110 through _Colori_145 all
@@ -665,9 +664,4 @@ Partial Friend Class ColoriNewPuntaMouse
             Tempo.Enabled = True
         End If
     End Sub
-
-#End Region
-#Region "fine"
-
-#End Region
 End Class
